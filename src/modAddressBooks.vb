@@ -34,4 +34,8 @@ End Namespace
 
 Namespace ObvoNo
     Public Delegate Sub UploadedFileInfoCompletedEventHandler(ByVal sender As Object, ByVal e As UploadedFileInfoCompletedEvent)
+
+    Public Class UploadedFileInfoCompletedEvent
+        Inherits System.EventArgs
+    End Class
 End Namespace
