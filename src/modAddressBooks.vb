@@ -21,6 +21,9 @@ Namespace ObvoNo
             Return DialogResult.Cancel
         End Function
     End Class
+
+    Public Class UploadedFileInfo
+    End Class
 End Namespace
 
 Namespace RensaLia
